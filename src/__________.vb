@@ -13,7 +13,7 @@ Public Class 試験問題画面数学計算
     ''' <summary>
     ''' This is counted once, relative to the working directory.
     ''' </summary>
-    Dim FileCount As Integer = System.IO.Directory.GetFiles("問題\計算問題").Length
+    Dim FileCount As Integer = System.IO.Directory.GetFiles("問題/計算問題").Length
 
     Private Sub 試験問題画面数学計算_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         RadioButton1.Focus()
@@ -23,9 +23,9 @@ Public Class 試験問題画面数学計算
         ' The result file is emptied so that this run appends exactly one ○ or × per question.
         My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "", False)
         Dim RanNumber As New System.Random
-        ' Next excludes its upper bound, so with 20 files here the number is 1 to 19. The
+        ' Next excludes its upper bound, hence FileCount + 1: with 20 files the number is 1 to 20. The
         ' question, choices and answer files all share that number as their name.
-        RanI = RanNumber.Next(1, FileCount)
+        RanI = RanNumber.Next(1, FileCount + 1)
         RanS = CStr(RanI)
         ' 試験問題番号.txt starts fresh here and is appended to afterwards. 試験問題番号2.txt only ever holds
         ' the current number.
@@ -95,7 +95,7 @@ Public Class 試験問題画面数学計算
         Else
             time = time2
             Dim RanNumber As New System.Random
-            RanI = RanNumber.Next(1, FileCount)
+            RanI = RanNumber.Next(1, FileCount + 1)
             RanS = CStr(RanI)
             My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), RanI, True)
             My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), vbCrLf, True)
@@ -166,7 +166,7 @@ Public Class 試験問題画面数学計算
             Else
                 time = time2
                 Dim RanNumber As New System.Random
-                RanI = RanNumber.Next(1, FileCount)
+                RanI = RanNumber.Next(1, FileCount + 1)
                 RanS = CStr(RanI)
                 My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), RanI, True)
                 My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), vbCrLf, True)

@@ -3,7 +3,7 @@ Public Class 試験問題画面国語漢字書き
     ''' This is counted once, when the form is created, relative to the working directory. Every
     ''' file in the folder counts.
     ''' </summary>
-    Dim FileCount As Integer = IO.Directory.GetFiles("問題\漢字（書き）").Length
+    Dim FileCount As Integer = IO.Directory.GetFiles("問題/漢字（書き）").Length
 
     Dim time As Integer = Module1.time2
     Dim time2 As Integer = Module1.time2
@@ -25,9 +25,8 @@ Public Class 試験問題画面国語漢字書き
 
         '問題数を書く
         Dim Rnd As System.Random = New System.Random()
-        ' The upper bound is exclusive: with 20 files, numbers 1 to 19 are drawn. An empty folder
-        ' makes Next throw.
-        RanI = Rnd.Next(1, FileCount)
+        ' The upper bound is exclusive, hence FileCount + 1: with 20 files, numbers 1 to 20 are drawn.
+        RanI = Rnd.Next(1, FileCount + 1)
         RanS = CStr(RanI)
         ' 試験問題番号.txt is truncated here and then gains one number per line for each question.
         ' 試験問題番号2.txt holds only the current number.
@@ -62,6 +61,7 @@ Public Class 試験問題画面国語漢字書き
 
         'ファイルを閉じる
         sr.Close()
+        My.Computer.FileSystem.WriteAllText("試験問題解答.txt", kaitou & vbCrLf, True)
 
         'i=問題数
         i = i + 1
@@ -80,7 +80,7 @@ Public Class 試験問題画面国語漢字書き
 
             '問題を変える
             Dim Rnd As System.Random = New System.Random()
-            RanI = Rnd.Next(1, FileCount)
+            RanI = Rnd.Next(1, FileCount + 1)
             RanS = CStr(RanI)
             My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
             My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
@@ -126,6 +126,7 @@ Public Class 試験問題画面国語漢字書き
 
             'ファイルを閉じる
             sr.Close()
+            My.Computer.FileSystem.WriteAllText("試験問題解答.txt", kaitou & vbCrLf, True)
 
             'i=問題数
             i = i + 1
@@ -141,7 +142,7 @@ Public Class 試験問題画面国語漢字書き
                 time = time2
                 '問題を変える
                 Dim Rnd As System.Random = New System.Random()
-                RanI = Rnd.Next(1, FileCount)
+                RanI = Rnd.Next(1, FileCount + 1)
                 RanS = CStr(RanI)
                 My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
                 My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)

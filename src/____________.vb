@@ -3,7 +3,7 @@ Public Class 試験問題画面国語四字熟語
     ''' This is counted once, when the form is created, relative to the working directory. Every
     ''' file in the folder counts.
     ''' </summary>
-    Dim FileCount As Integer = IO.Directory.GetFiles("問題\四字熟語").Length
+    Dim FileCount As Integer = IO.Directory.GetFiles("問題/四字熟語").Length
 
     Dim time As Integer = Module1.time2
     Dim time2 As Integer = Module1.time2
@@ -25,9 +25,8 @@ Public Class 試験問題画面国語四字熟語
 
         '問題数を書く
         Dim Rnd As System.Random = New System.Random()
-        ' Next excludes its upper bound: with 20 files, numbers 1 to 19 are drawn. An empty folder
-        ' makes Next throw.
-        RanI = Rnd.Next(1, FileCount)
+        ' Next excludes its upper bound, hence FileCount + 1: with 20 files, numbers 1 to 20 are drawn.
+        RanI = Rnd.Next(1, FileCount + 1)
         RanS = CStr(RanI)
         ' 試験問題番号.txt is truncated here and then gains one number per line for each question.
         ' 試験問題番号2.txt holds only the current number.
@@ -62,6 +61,7 @@ Public Class 試験問題画面国語四字熟語
 
         'ファイルを閉じる
         sr.Close()
+        My.Computer.FileSystem.WriteAllText("試験問題解答.txt", kaitou & vbCrLf, True)
 
         'i=問題数
         i = i + 1
@@ -80,7 +80,7 @@ Public Class 試験問題画面国語四字熟語
 
             '問題を変える
             Dim Rnd As System.Random = New System.Random()
-            RanI = Rnd.Next(1, FileCount)
+            RanI = Rnd.Next(1, FileCount + 1)
             RanS = CStr(RanI)
             My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
             My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
@@ -127,6 +127,7 @@ Public Class 試験問題画面国語四字熟語
 
             'ファイルを閉じる
             sr.Close()
+            My.Computer.FileSystem.WriteAllText("試験問題解答.txt", kaitou & vbCrLf, True)
 
             'i=問題数
             i = i + 1
@@ -142,7 +143,7 @@ Public Class 試験問題画面国語四字熟語
                 time = time2
                 '問題を変える
                 Dim Rnd As System.Random = New System.Random()
-                RanI = Rnd.Next(1, FileCount)
+                RanI = Rnd.Next(1, FileCount + 1)
                 RanS = CStr(RanI)
                 My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
                 My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
