@@ -9,7 +9,6 @@ Public Class 試験問題画面数学計算
     Dim time2 As Integer = Module1.time2
     Dim RanI As Integer = 0
     Dim RanS As String
-    Dim k As String
     ''' <summary>
     ''' This is counted once, relative to the working directory.
     ''' </summary>
@@ -44,7 +43,6 @@ Public Class 試験問題画面数学計算
         Do Until sr2.Peek() = -1
             ' Each pass reads four lines. With more than four lines, the last group wins. With
             ' fewer, the remaining texts get Nothing.
-            Dim sikihako As Integer = 1
             RadioButton1.Text = sr2.ReadLine()
             RadioButton2.Text = sr2.ReadLine()
             RadioButton3.Text = sr2.ReadLine()
@@ -110,7 +108,6 @@ Public Class 試験問題画面数学計算
             sr1.Close()
             Dim sr2 As New System.IO.StreamReader("選択肢\計算問題\" + RanS + ".txt", System.Text.Encoding.Default)
             Do Until sr2.Peek() = -1
-                Dim sikihako As Integer = 1
                 RadioButton1.Text = sr2.ReadLine()
                 RadioButton2.Text = sr2.ReadLine()
                 RadioButton3.Text = sr2.ReadLine()
@@ -180,7 +177,6 @@ Public Class 試験問題画面数学計算
                 sr1.Close()
                 Dim sr2 As New System.IO.StreamReader("選択肢\計算問題\" + RanS + ".txt", System.Text.Encoding.Default)
                 Do Until sr2.Peek() = -1
-                    Dim sikihako As Integer = 1
                     RadioButton1.Text = sr2.ReadLine()
                     RadioButton2.Text = sr2.ReadLine()
                     RadioButton3.Text = sr2.ReadLine()
