@@ -20,7 +20,7 @@ Public Class 試験問題画面数学計算
 
     Private Sub 問題表示画面数学計算_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The result file is emptied so that this run appends exactly one ○ or × per question.
-        My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "", False)
+        My.Computer.FileSystem.WriteAllText("試験問題解答.txt", "", False)
         Dim RanNumber As New System.Random
         ' Next excludes its upper bound, hence FileCount + 1: with 20 files the number is 1 to 20. The
         ' question, choices and answer files all share that number as their name.
@@ -28,9 +28,9 @@ Public Class 試験問題画面数学計算
         RanS = CStr(RanI)
         ' 試験問題番号.txt starts fresh here and is appended to afterwards. 試験問題番号2.txt only ever holds
         ' the current number.
-        My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), RanI, False)
-        My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), vbCrLf, True)
-        My.Computer.FileSystem.WriteAllText(("試験問題番号2.txt"), RanI, False)
+        My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, False)
+        My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
+        My.Computer.FileSystem.WriteAllText("試験問題番号2.txt", RanI, False)
 
         Label1.Text = "問題" + CStr(i)
         Dim sr1 As New System.IO.StreamReader("問題\計算問題\" + RanS + ".txt", System.Text.Encoding.Default)
@@ -77,9 +77,9 @@ Public Class 試験問題画面数学計算
         End If
 
         If Kotae = kotaetext Then
-            My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "○", True)
+            My.Computer.FileSystem.WriteAllText("試験問題解答.txt", "○", True)
         Else
-            My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "×", True)
+            My.Computer.FileSystem.WriteAllText("試験問題解答.txt", "×", True)
         End If
         i = i + 1
 
@@ -95,9 +95,9 @@ Public Class 試験問題画面数学計算
             Dim RanNumber As New System.Random
             RanI = RanNumber.Next(1, FileCount + 1)
             RanS = CStr(RanI)
-            My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), RanI, True)
-            My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), vbCrLf, True)
-            My.Computer.FileSystem.WriteAllText(("試験問題番号2.txt"), RanI, False)
+            My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
+            My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
+            My.Computer.FileSystem.WriteAllText("試験問題番号2.txt", RanI, False)
 
             TextBox1.Text = ""
             Label1.Text = "問題" + CStr(i)
@@ -148,9 +148,9 @@ Public Class 試験問題画面数学計算
                 kotaetext = 4
             End If
             If Kotae = kotaetext Then
-                My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "○", True)
+                My.Computer.FileSystem.WriteAllText("試験問題解答.txt", "○", True)
             Else
-                My.Computer.FileSystem.WriteAllText(("試験問題解答.txt"), "×", True)
+                My.Computer.FileSystem.WriteAllText("試験問題解答.txt", "×", True)
             End If
 
             i = i + 1
@@ -165,9 +165,9 @@ Public Class 試験問題画面数学計算
                 Dim RanNumber As New System.Random
                 RanI = RanNumber.Next(1, FileCount + 1)
                 RanS = CStr(RanI)
-                My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), RanI, True)
-                My.Computer.FileSystem.WriteAllText(("試験問題番号.txt"), vbCrLf, True)
-                My.Computer.FileSystem.WriteAllText(("試験問題番号2.txt"), RanI, False)
+                My.Computer.FileSystem.WriteAllText("試験問題番号.txt", RanI, True)
+                My.Computer.FileSystem.WriteAllText("試験問題番号.txt", vbCrLf, True)
+                My.Computer.FileSystem.WriteAllText("試験問題番号2.txt", RanI, False)
                 TextBox1.Text = ""
                 Label1.Text = "問題" + CStr(i)
                 Dim sr1 As New System.IO.StreamReader("問題\計算問題\" + RanS + ".txt", System.Text.Encoding.Default)
