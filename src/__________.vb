@@ -61,18 +61,14 @@ Public Class 試験問題画面数学計算
             Kotae = sr3.ReadLine
         Loop
         sr3.Close()
-        Dim A As Boolean = RadioButton1.Checked
-        Dim B As Boolean = RadioButton2.Checked
-        Dim C As Boolean = RadioButton3.Checked
-        Dim D As Boolean = RadioButton4.Checked
         ' If no button is checked, kotaetext stays "1" and is graded as the first choice.
-        If A = True Then
+        If RadioButton1.Checked Then
             kotaetext = 1
-        ElseIf B = True Then
+        ElseIf RadioButton2.Checked Then
             kotaetext = 2
-        ElseIf C = True Then
+        ElseIf RadioButton3.Checked Then
             kotaetext = 3
-        ElseIf D = True Then
+        ElseIf RadioButton4.Checked Then
             kotaetext = 4
         End If
 
@@ -134,17 +130,13 @@ Public Class 試験問題画面数学計算
                 Kotae = sr3.ReadLine
             Loop
             sr3.Close()
-            Dim A As Boolean = RadioButton1.Checked
-            Dim B As Boolean = RadioButton2.Checked
-            Dim C As Boolean = RadioButton3.Checked
-            Dim D As Boolean = RadioButton4.Checked
-            If A = True Then
+            If RadioButton1.Checked Then
                 kotaetext = 1
-            ElseIf B = True Then
+            ElseIf RadioButton2.Checked Then
                 kotaetext = 2
-            ElseIf C = True Then
+            ElseIf RadioButton3.Checked Then
                 kotaetext = 3
-            ElseIf D = True Then
+            ElseIf RadioButton4.Checked Then
                 kotaetext = 4
             End If
             If Kotae = kotaetext Then
